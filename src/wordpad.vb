@@ -99,7 +99,7 @@ Public Class wordpad
 
     Private Sub 貼り付けToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 貼り付けToolStripMenuItem.Click
         ' Pastes only when the clipboard holds text, so images and other formats are ignored.
-        If Clipboard.GetDataObject().GetDataPresent(DataFormats.Text) Then
+        If Clipboard.ContainsData(DataFormats.Text) Then
             RichTextBox1.Paste()
         End If
     End Sub
