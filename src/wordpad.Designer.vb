@@ -364,7 +364,7 @@ Partial Class wordpad
         '
         'OpenFileDialog1
         '
-        Me.OpenFileDialog1.FileName = "OpenFileDialog1"
+        Me.OpenFileDialog1.FileName = ""
         Me.OpenFileDialog1.Filter = "テキストドキュメント|*.txt|HTMLドキュメント|*.html|HTMファイル|*.htm|XMLファイル|*.xml" & _
             "|VBスクリプトファイル|*.vbs|Javaスクリプトファイル|*.js|Microsoft Visual Basicソースフ" & _
             "ァイル|*.vb|CalbeVan文書ファイル|*.sbd|全てのファイル|*.*"

@@ -3,7 +3,7 @@ Imports System.IO
 Public Class wordpad
 
     Private Sub 開くToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 開くToolStripMenuItem.Click
-        OpenFileDialog1.ShowDialog()
+        If OpenFileDialog1.ShowDialog() <> DialogResult.OK Then Exit Sub
         Me.Text = Path.GetFileName(OpenFileDialog1.FileName) + " - CalbeVan"
         状態.Text = "エディタ:ファイルを開きました"
     End Sub
@@ -19,7 +19,7 @@ Public Class wordpad
     End Sub
 
     Private Sub 保存ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 保存ToolStripMenuItem.Click
-        SaveFileDialog1.ShowDialog()
+        If SaveFileDialog1.ShowDialog() <> DialogResult.OK Then Exit Sub
         ' FileOk runs inside ShowDialog and copies the save path into OpenFileDialog1, so by this
         ' line the title shows the new name.
         Me.Text = Path.GetFileName(OpenFileDialog1.FileName) + " - CalbeVan"
@@ -29,8 +29,11 @@ Public Class wordpad
     Private Sub SaveFileDialog1_FileOk(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles SaveFileDialog1.FileOk
         Dim fpo As StreamWriter
         fpo = New StreamWriter(SaveFileDialog1.FileName, False, System.Text.Encoding.GetEncoding("Shift-JIS"))
-        fpo.Write(RichTextBox1.Text)
-        fpo.Close()
+        Try
+            fpo.Write(RichTextBox1.Text)
+        Finally
+            fpo.Close()
+        End Try
         ' OpenFileDialog1.FileName holds the current document path; 上書き保存 and the title both read
         ' it from here.
         OpenFileDialog1.FileName() = SaveFileDialog1.FileName()
@@ -38,10 +41,18 @@ Public Class wordpad
     End Sub
 
     Private Sub 上書き保存ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 上書き保存ToolStripMenuItem.Click
+        ' With no document path yet, 上書き保存 asks for one as 保存 does.
+        If OpenFileDialog1.FileName = "" Then
+            保存ToolStripMenuItem_Click(sender, e)
+            Exit Sub
+        End If
         Dim fpo As StreamWriter
         fpo = New StreamWriter(OpenFileDialog1.FileName, False, System.Text.Encoding.GetEncoding("Shift-JIS"))
-        fpo.Write(RichTextBox1.Text)
-        fpo.Close()
+        Try
+            fpo.Write(RichTextBox1.Text)
+        Finally
+            fpo.Close()
+        End Try
         ' Reading the file back shows the editor text as Shift-JIS actually stored it.
         RichTextBox1.Text = System.IO.File.ReadAllText(OpenFileDialog1.FileName, System.Text.Encoding.GetEncoding("Shift-JIS"))
         状態.Text = "エディタ:保存しました"

@@ -74,6 +74,12 @@ Public Class WordpadTests
     Public Sub SaveWritesShiftJisAndOverwriteSaveWritesBackToTheSamePath()
         Dim file = Path.Combine(folder, "保存.txt")
         form.RichTextBox1.Text = "保存する文書" & vbLf & "二行目"
+        ' With no document path yet, 上書き保存 asks for one as 保存 does; cancelling it saves nothing.
+        AnswerDialog(Nothing)
+        form.上書き保存ToolStripMenuItem.PerformClick()
+        Assert.Equal("CalbeVan 文書パッド", form.Text)
+        Assert.Equal("", form.状態.Text)
+
         AnswerDialog(file)
         form.保存ToolStripMenuItem.PerformClick()
         Assert.Equal(sjis.GetBytes("保存する文書" & vbLf & "二行目"), IO.File.ReadAllBytes(file))
