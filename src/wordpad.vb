@@ -64,11 +64,8 @@ Public Class wordpad
 
 
     Private Sub 日付時刻ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 日付時刻ToolStripMenuItem.Click
-        Dim ト, ト2 As Date
-        ト = Now()
-        ト2 = CDate(ト)
         ' AppendText adds at the end of the text, not at the caret.
-        RichTextBox1.AppendText(ト2)
+        RichTextBox1.AppendText(Now())
     End Sub
 
     Private Sub 新規作成ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 新規作成ToolStripMenuItem.Click
@@ -116,10 +113,7 @@ Public Class wordpad
     End Sub
 
     Private Sub StatusTimer_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles StatusTimer.Tick
-        Dim ト, ト2 As Date
-        ト = Now()
-        ト2 = CDate(ト)
-        時間表示.Text = ト2
+        時間表示.Text = Now()
     End Sub
 
 
