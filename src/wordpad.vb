@@ -36,7 +36,7 @@ Public Class wordpad
         End Try
         ' OpenFileDialog1.FileName holds the current document path; 上書き保存 and the title both read
         ' it from here.
-        OpenFileDialog1.FileName() = SaveFileDialog1.FileName()
+        OpenFileDialog1.FileName = SaveFileDialog1.FileName
         状態.Text = "エディタ:保存できました"
     End Sub
 
